@@ -40,7 +40,7 @@ Public Class Form1
 	Private Sub UpdateHex()
 		Dim s As String = txtDec.Text.Trim
 		Try
-			Dim ws As String = StrConv(s, VbStrConv.Wide) 'すべて全角にする
+			Dim ws As String = StrConv(s, VbStrConv.Narrow) 'すべて半角にする
 			' Negative values print as 32-bit two's complement, so -1 becomes FFFFFFFF.
 			s = Integer.Parse(ws).ToString("X")
 		Catch
@@ -57,7 +57,7 @@ Public Class Form1
 	Private Sub UpdateDec()
 		Dim s As String = txtHex.Text.Trim
 		Try
-			Dim ws As String = StrConv(s, VbStrConv.Wide) '全角にする
+			Dim ws As String = StrConv(s, VbStrConv.Narrow) '半角にする
 			' HexNumber reads up to eight digits as a signed Integer, so FFFFFFFF gives -1; longer
 			' values overflow and show the message.
 			s = Integer.Parse(ws, Globalization.NumberStyles.HexNumber).ToString
