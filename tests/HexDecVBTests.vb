@@ -27,6 +27,9 @@ Public Class HexDecVBTests
         TypeInto(dec, "4096")
         LeaveBox(dec)
         Assert.Equal("1000", hex.Text)
+        TypeInto(dec, "9223372036854775808")
+        LeaveBox(dec)
+        Assert.Equal("7FFFFFFFFFFFFFFF", hex.Text)
     End Sub
 
     <Fact>

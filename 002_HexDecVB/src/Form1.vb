@@ -25,11 +25,11 @@ Public Class Form1
 
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedSingle      'フォームの境界線
         ' Both boxes need the same range, because assigning a Value outside the other box's range
-        ' throws.
-        numUDHex.Maximum = Decimal.MaxValue
-        numUDHex.Minimum = Decimal.MinValue
-        numUDDec.Maximum = Decimal.MaxValue
-        numUDDec.Minimum = Decimal.MinValue
+        ' throws, and the Long range, because the hex box shows Value as a Long.
+        numUDHex.Maximum = Long.MaxValue
+        numUDHex.Minimum = Long.MinValue
+        numUDDec.Maximum = Long.MaxValue
+        numUDDec.Minimum = Long.MinValue
         ' Hexadecimal changes only how Value is shown, so copying Value between the boxes is the
         ' whole conversion.
         numUDHex.Hexadecimal = True     '16進数
